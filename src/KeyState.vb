@@ -1,0 +1,75 @@
+Module KeyState
+    Public HotKeyText As String
+    Public HotKeyCode As Integer
+    Public HotKeyIs As Boolean
+    Public HotAlt As Boolean
+    Public HotCtrl As Boolean
+    Public HotShift As Boolean
+    Public HotKeyStr As String
+    Public BalloonEnabled As Boolean
+    Public BalloonDisplay As Boolean
+    Public StartUp As Boolean
+    Public KeyboardOnTop As Boolean
+    Public KeyboardTransparent As Boolean
+    Public Nasalised As Boolean
+
+    ''' <summary>
+    ''' GetAsyncKeyState reads the key at the moment of the call, not from this thread's message
+    ''' queue. Its high bit means down and its low bit means pressed since an earlier query.
+    ''' </summary>
+    Private Declare Function GetAsyncKeyState Lib "user32" Alias "GetAsyncKeyState" (ByVal vKey As Integer) As Short
+    Private Declare Function GetKeyState Lib "user32" Alias "GetKeyState" (ByVal nVirtKey As Integer) As Short
+
+    Public Function IsCapsLockOn() As Boolean
+        ' 20 = Caps Lock, low bit set when toggled on
+        Dim result As Boolean = (GetKeyState(20) And 1) <> 0
+        Return result
+    End Function
+
+    Public Function IsShiftDown() As Boolean
+        ' Windows virtual-key 16 is Shift on either side. Any nonzero bit counts as down here and
+        ' in the checks below.
+        Dim result As Boolean = GetAsyncKeyState(16) <> 0
+        Return result
+    End Function
+
+    Public Function IsLeftAltDown() As Boolean
+        ' 164 and 165 are left and right Alt; 18 matches either.
+        Dim result As Boolean = GetAsyncKeyState(164) <> 0
+        Return result
+    End Function
+
+    Public Function IsRightAltDown() As Boolean
+        Dim result As Boolean = GetAsyncKeyState(165) <> 0
+        Return result
+    End Function
+
+    Public Function IsAltDown() As Boolean
+        Dim result As Boolean = GetAsyncKeyState(18) <> 0
+        Return result
+    End Function
+
+    Public Function IsCtrlDown() As Boolean
+        ' 17 is Ctrl on either side.
+        Dim result As Boolean = GetAsyncKeyState(17) <> 0
+        Return result
+    End Function
+
+    ''' <summary>
+    ''' The fields are copied from saved settings only here, so they stay as loaded until this runs
+    ''' again.
+    ''' </summary>
+    Public Sub LoadHotkeySettings()
+        HotKeyIs = SettingsAccess.GetSettings().HotKeyIs
+        HotAlt = SettingsAccess.GetSettings().HotAlt
+        HotCtrl = SettingsAccess.GetSettings().HotCtrl
+        HotShift = SettingsAccess.GetSettings().HotShift
+        HotKeyStr = SettingsAccess.GetSettings().HotKeyStr
+        BalloonEnabled = SettingsAccess.GetSettings().BalloonE
+        BalloonDisplay = SettingsAccess.GetSettings().BalloonD
+        StartUp = SettingsAccess.GetSettings().StartUp
+        KeyboardOnTop = SettingsAccess.GetSettings().KbOnTop
+        KeyboardTransparent = SettingsAccess.GetSettings().KbTrans
+        Nasalised = SettingsAccess.GetSettings().Nasalised
+    End Sub
+End Module
