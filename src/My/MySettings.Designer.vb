@@ -185,4 +185,12 @@ Partial Public NotInheritable Class MySettings
         End Set
     End Property
 End Class
+<Global.Microsoft.VisualBasic.HideModuleNameAttribute()> _
+Friend Module MySettingsProperty
+    Friend ReadOnly Property Settings() As Global.My.MySettings
+        Get
+            Return Global.My.MySettings.Default
+        End Get
+    End Property
+End Module
 End Namespace
