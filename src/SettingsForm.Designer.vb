@@ -385,7 +385,7 @@ Partial Class SettingsForm
         Me.DismissButton.Name = "Button3"
         Me.DismissButton.Size = New System.Drawing.Size(75, 23)
         Me.DismissButton.TabIndex = 13
-        Me.DismissButton.Text = "Accept"
+        Me.DismissButton.Text = "Cancel"
         Me.DismissButton.UseVisualStyleBackColor = True
         '
         'SaveButton
@@ -394,7 +394,7 @@ Partial Class SettingsForm
         Me.SaveButton.Name = "Button4"
         Me.SaveButton.Size = New System.Drawing.Size(75, 23)
         Me.SaveButton.TabIndex = 14
-        Me.SaveButton.Text = "Cancel"
+        Me.SaveButton.Text = "Accept"
         Me.SaveButton.UseVisualStyleBackColor = True
         '
         'SettingsForm

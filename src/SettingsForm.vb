@@ -19,7 +19,7 @@ Public NotInheritable Class SettingsForm
         SettingsAccess.GetSettings().HotShift = ShiftCheck.Checked
         SettingsAccess.GetSettings().HotAlt = AltCheck.Checked
         ' Items are strings, so the stored name matches what load_settings selects.
-        SettingsAccess.GetSettings().HotKeyStr = KeyCombo.SelectedItem.ToString
+        SettingsAccess.GetSettings().HotKeyStr = CStr(KeyCombo.SelectedItem)
         SettingsAccess.GetSettings().BalloonE = BalloonEnabledCheck.Checked
         SettingsAccess.GetSettings().BalloonD = BalloonDisplayCheck.Checked
         SettingsAccess.GetSettings().Nasalised = NasalisedCheck.Checked

@@ -37,4 +37,72 @@ Public Class SettingsFormTests
             Assert.Equal({hotKeyIs, hotKeyIs, hotKeyIs, hotKeyIs}, Editable(dialog))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub EnableHotkeyEnablesAndDisablesModifiersAndKey()
+        SaveSettings(False, "F5")
+        Using dialog = OpenDialog()
+            dialog.HotKeyIsCheck.Checked = True
+            Assert.Equal({True, True, True, True}, Editable(dialog))
+            dialog.HotKeyIsCheck.Checked = False
+            Assert.Equal({False, False, False, False}, Editable(dialog))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AcceptWritesTheEightValuesAndReloadsKeyState()
+        SaveSettings(False, "F5")
+        Using dialog = OpenDialog()
+            dialog.HotKeyIsCheck.Checked = True
+            dialog.CtrlCheck.Checked = True
+            dialog.ShiftCheck.Checked = True
+            dialog.AltCheck.Checked = True
+            dialog.KeyCombo.SelectedItem = "F9"
+            dialog.BalloonEnabledCheck.Checked = True
+            dialog.BalloonDisplayCheck.Checked = True
+            dialog.NasalisedCheck.Checked = True
+            Assert.Equal("Accept", dialog.SaveButton.Text)
+            dialog.SaveButton.PerformClick()
+            Assert.True(dialog.IsDisposed)
+        End Using
+
+        Dim settings = SettingsAccess.GetSettings()
+        settings.Reload()
+        Assert.Equal({True, True, True, True, True, True, True},
+                     {settings.HotKeyIs, settings.HotCtrl, settings.HotShift, settings.HotAlt, settings.BalloonE, settings.BalloonD, settings.Nasalised})
+        Assert.Equal("F9", settings.HotKeyStr)
+        Assert.Equal({True, True, True, True, True, True, True},
+                     {KeyState.HotKeyIs, KeyState.HotCtrl, KeyState.HotShift, KeyState.HotAlt, KeyState.BalloonEnabled, KeyState.BalloonDisplay, KeyState.Nasalised})
+        Assert.Equal("F9", KeyState.HotKeyStr)
+    End Sub
+
+    <Fact>
+    Public Sub AcceptWithNoKeyChosenSavesTheOtherValues()
+        SaveSettings(False, "C")
+        Using dialog = OpenDialog()
+            Assert.Null(dialog.KeyCombo.SelectedItem)
+            dialog.NasalisedCheck.Checked = False
+            dialog.SaveButton.PerformClick()
+        End Using
+
+        SettingsAccess.GetSettings().Reload()
+        Assert.False(SettingsAccess.GetSettings().Nasalised)
+        Assert.False(KeyState.Nasalised)
+    End Sub
+
+    <Fact>
+    Public Sub CancelClosesAndWritesNothing()
+        SaveSettings(False, "F5")
+        Using dialog = OpenDialog()
+            dialog.HotKeyIsCheck.Checked = True
+            dialog.NasalisedCheck.Checked = False
+            Assert.Equal("Cancel", dialog.DismissButton.Text)
+            dialog.DismissButton.PerformClick()
+            Assert.True(dialog.IsDisposed)
+        End Using
+
+        SettingsAccess.GetSettings().Reload()
+        Assert.False(SettingsAccess.GetSettings().HotKeyIs)
+        Assert.True(SettingsAccess.GetSettings().Nasalised)
+    End Sub
 End Class
