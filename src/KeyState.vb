@@ -27,31 +27,31 @@ Module KeyState
     End Function
 
     Public Function IsShiftDown() As Boolean
-        ' Windows virtual-key 16 is Shift on either side. Any nonzero bit counts as down here and
+        ' Windows virtual-key 16 is Shift on either side. Only the high bit counts as down here and
         ' in the checks below.
-        Dim result As Boolean = GetAsyncKeyState(16) <> 0
+        Dim result As Boolean = (GetAsyncKeyState(16) And &H8000) <> 0
         Return result
     End Function
 
     Public Function IsLeftAltDown() As Boolean
         ' 164 and 165 are left and right Alt; 18 matches either.
-        Dim result As Boolean = GetAsyncKeyState(164) <> 0
+        Dim result As Boolean = (GetAsyncKeyState(164) And &H8000) <> 0
         Return result
     End Function
 
     Public Function IsRightAltDown() As Boolean
-        Dim result As Boolean = GetAsyncKeyState(165) <> 0
+        Dim result As Boolean = (GetAsyncKeyState(165) And &H8000) <> 0
         Return result
     End Function
 
     Public Function IsAltDown() As Boolean
-        Dim result As Boolean = GetAsyncKeyState(18) <> 0
+        Dim result As Boolean = (GetAsyncKeyState(18) And &H8000) <> 0
         Return result
     End Function
 
     Public Function IsCtrlDown() As Boolean
         ' 17 is Ctrl on either side.
-        Dim result As Boolean = GetAsyncKeyState(17) <> 0
+        Dim result As Boolean = (GetAsyncKeyState(17) And &H8000) <> 0
         Return result
     End Function
 

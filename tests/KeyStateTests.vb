@@ -29,6 +29,8 @@ Public Class KeyStateTests
         Assert.Equal({False, False, True, True, False}, WhileHeld("Alt_L"))
         Assert.Equal({False, False, True, False, True}, WhileHeld("108"))
         Assert.Equal({False, False, False, False, False}, Modifiers())
+        Xdotool("key Shift_L Control_L Alt_L 108")
+        Assert.Equal({False, False, False, False, False}, Modifiers())
     End Sub
 
     <Fact>
