@@ -60,16 +60,16 @@ Module KeyState
     ''' again.
     ''' </summary>
     Public Sub LoadHotkeySettings()
-        HotKeyIs = SettingsAccess.GetSettings().HotKeyIs
-        HotAlt = SettingsAccess.GetSettings().HotAlt
-        HotCtrl = SettingsAccess.GetSettings().HotCtrl
-        HotShift = SettingsAccess.GetSettings().HotShift
-        HotKeyStr = SettingsAccess.GetSettings().HotKeyStr
-        BalloonEnabled = SettingsAccess.GetSettings().BalloonE
-        BalloonDisplay = SettingsAccess.GetSettings().BalloonD
-        StartUp = SettingsAccess.GetSettings().StartUp
-        KeyboardOnTop = SettingsAccess.GetSettings().KbOnTop
-        KeyboardTransparent = SettingsAccess.GetSettings().KbTrans
-        Nasalised = SettingsAccess.GetSettings().Nasalised
+        HotKeyIs = My.Settings.HotKeyIs
+        HotAlt = My.Settings.HotAlt
+        HotCtrl = My.Settings.HotCtrl
+        HotShift = My.Settings.HotShift
+        HotKeyStr = My.Settings.HotKeyStr
+        BalloonEnabled = My.Settings.BalloonE
+        BalloonDisplay = My.Settings.BalloonD
+        StartUp = My.Settings.StartUp
+        KeyboardOnTop = My.Settings.KbOnTop
+        KeyboardTransparent = My.Settings.KbTrans
+        Nasalised = My.Settings.Nasalised
     End Sub
 End Module

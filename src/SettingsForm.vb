@@ -14,16 +14,16 @@ Public NotInheritable Class SettingsForm
     End Sub
 
     Private Sub SaveButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveButton.Click
-        SettingsAccess.GetSettings().HotKeyIs = HotKeyIsCheck.Checked
-        SettingsAccess.GetSettings().HotCtrl = CtrlCheck.Checked
-        SettingsAccess.GetSettings().HotShift = ShiftCheck.Checked
-        SettingsAccess.GetSettings().HotAlt = AltCheck.Checked
+        My.Settings.HotKeyIs = HotKeyIsCheck.Checked
+        My.Settings.HotCtrl = CtrlCheck.Checked
+        My.Settings.HotShift = ShiftCheck.Checked
+        My.Settings.HotAlt = AltCheck.Checked
         ' Items are strings, so the stored name matches what load_settings selects.
-        SettingsAccess.GetSettings().HotKeyStr = CStr(KeyCombo.SelectedItem)
-        SettingsAccess.GetSettings().BalloonE = BalloonEnabledCheck.Checked
-        SettingsAccess.GetSettings().BalloonD = BalloonDisplayCheck.Checked
-        SettingsAccess.GetSettings().Nasalised = NasalisedCheck.Checked
-        SettingsAccess.GetSettings().Save()
+        My.Settings.HotKeyStr = CStr(KeyCombo.SelectedItem)
+        My.Settings.BalloonE = BalloonEnabledCheck.Checked
+        My.Settings.BalloonD = BalloonDisplayCheck.Checked
+        My.Settings.Nasalised = NasalisedCheck.Checked
+        My.Settings.Save()
         ' Runs after Save so the hotkey is loaded again from the values just written.
         KeyState.LoadHotkeySettings()
         MyBase.Dispose()

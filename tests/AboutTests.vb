@@ -37,14 +37,14 @@ Public Class AboutTests
             Assert.True(KeyState.KeyboardOnTop)
             Assert.True(about.TopMost)
             Assert.Same(ImageResources.GetBitmap06(), about.PinBox.Image)
-            SettingsAccess.GetSettings().Reload()
-            Assert.True(SettingsAccess.GetSettings().KbOnTop)
+            My.MySettings.Default.Reload()
+            Assert.True(My.MySettings.Default.KbOnTop)
 
             Raise(about.PinBox, "OnClick")
             Assert.False(KeyState.KeyboardOnTop)
             Assert.False(about.TopMost)
-            SettingsAccess.GetSettings().Reload()
-            Assert.False(SettingsAccess.GetSettings().KbOnTop)
+            My.MySettings.Default.Reload()
+            Assert.False(My.MySettings.Default.KbOnTop)
         End Using
 
         KeyState.LoadHotkeySettings()

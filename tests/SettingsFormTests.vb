@@ -1,6 +1,6 @@
 Public Class SettingsFormTests
     Private Shared Sub SaveSettings(hotKeyIs As Boolean, key As String)
-        Dim settings = SettingsAccess.GetSettings()
+        Dim settings = My.MySettings.Default
         settings.HotKeyIs = hotKeyIs
         settings.HotCtrl = hotKeyIs
         settings.HotShift = Not hotKeyIs
@@ -66,7 +66,7 @@ Public Class SettingsFormTests
             Assert.True(dialog.IsDisposed)
         End Using
 
-        Dim settings = SettingsAccess.GetSettings()
+        Dim settings = My.MySettings.Default
         settings.Reload()
         Assert.Equal({True, True, True, True, True, True, True},
                      {settings.HotKeyIs, settings.HotCtrl, settings.HotShift, settings.HotAlt, settings.BalloonE, settings.BalloonD, settings.Nasalised})
@@ -85,8 +85,8 @@ Public Class SettingsFormTests
             dialog.SaveButton.PerformClick()
         End Using
 
-        SettingsAccess.GetSettings().Reload()
-        Assert.False(SettingsAccess.GetSettings().Nasalised)
+        My.MySettings.Default.Reload()
+        Assert.False(My.MySettings.Default.Nasalised)
         Assert.False(KeyState.Nasalised)
     End Sub
 
@@ -101,8 +101,8 @@ Public Class SettingsFormTests
             Assert.True(dialog.IsDisposed)
         End Using
 
-        SettingsAccess.GetSettings().Reload()
-        Assert.False(SettingsAccess.GetSettings().HotKeyIs)
-        Assert.True(SettingsAccess.GetSettings().Nasalised)
+        My.MySettings.Default.Reload()
+        Assert.False(My.MySettings.Default.HotKeyIs)
+        Assert.True(My.MySettings.Default.Nasalised)
     End Sub
 End Class

@@ -1,9 +1,9 @@
 Public Class StartTests
     <Fact>
     Public Sub StartLoadsSavedSettingsAndItsMenuOpensEachWindowThenExits()
-        SettingsAccess.GetSettings().HotKeyIs = True
-        SettingsAccess.GetSettings().HotKeyStr = "F7"
-        SettingsAccess.GetSettings().Save()
+        My.MySettings.Default.HotKeyIs = True
+        My.MySettings.Default.HotKeyStr = "F7"
+        My.MySettings.Default.Save()
         KeyState.HotKeyIs = False
         KeyState.HotKeyStr = Nothing
         Dim opened As New List(Of Type)
