@@ -21,38 +21,32 @@ Module KeyState
     Private Declare Function GetKeyState Lib "user32" Alias "GetKeyState" (ByVal nVirtKey As Integer) As Short
 
     Public Function IsCapsLockOn() As Boolean
-        ' 20 = Caps Lock, low bit set when toggled on
-        Dim result As Boolean = (GetKeyState(20) And 1) <> 0
-        Return result
+        ' Low bit set when Caps Lock is toggled on
+        Return (GetKeyState(Keys.CapsLock) And 1) <> 0
     End Function
 
     Public Function IsShiftDown() As Boolean
-        ' Windows virtual-key 16 is Shift on either side. Only the high bit counts as down here and
-        ' in the checks below.
-        Dim result As Boolean = (GetAsyncKeyState(16) And &H8000) <> 0
-        Return result
+        ' ShiftKey is Shift on either side. Only the high bit counts as down here and in the checks
+        ' below.
+        Return (GetAsyncKeyState(Keys.ShiftKey) And &H8000) <> 0
     End Function
 
     Public Function IsLeftAltDown() As Boolean
-        ' 164 and 165 are left and right Alt; 18 matches either.
-        Dim result As Boolean = (GetAsyncKeyState(164) And &H8000) <> 0
-        Return result
+        ' LMenu and RMenu are left and right Alt; Menu matches either.
+        Return (GetAsyncKeyState(Keys.LMenu) And &H8000) <> 0
     End Function
 
     Public Function IsRightAltDown() As Boolean
-        Dim result As Boolean = (GetAsyncKeyState(165) And &H8000) <> 0
-        Return result
+        Return (GetAsyncKeyState(Keys.RMenu) And &H8000) <> 0
     End Function
 
     Public Function IsAltDown() As Boolean
-        Dim result As Boolean = (GetAsyncKeyState(18) And &H8000) <> 0
-        Return result
+        Return (GetAsyncKeyState(Keys.Menu) And &H8000) <> 0
     End Function
 
     Public Function IsCtrlDown() As Boolean
-        ' 17 is Ctrl on either side.
-        Dim result As Boolean = (GetAsyncKeyState(17) And &H8000) <> 0
-        Return result
+        ' ControlKey is Ctrl on either side.
+        Return (GetAsyncKeyState(Keys.ControlKey) And &H8000) <> 0
     End Function
 
     ''' <summary>
