@@ -25,13 +25,13 @@ Partial Class SettingsForm
         Me.components = New System.ComponentModel.Container
         Dim ListViewItem1 As System.Windows.Forms.ListViewItem = New System.Windows.Forms.ListViewItem(New String() {"Pairing List", "Pairing ListCtrl+N"}, "list.png")
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(SettingsForm))
-        Me.HeadingLabel = New System.Windows.Forms.Label
+        Me.HotKeyFootnoteLabel = New System.Windows.Forms.Label
         Me.CtrlCheck = New System.Windows.Forms.CheckBox
         Me.ShiftCheck = New System.Windows.Forms.CheckBox
         Me.AltCheck = New System.Windows.Forms.CheckBox
         Me.KeyCombo = New System.Windows.Forms.ComboBox
         Me.NasalisedCheck = New System.Windows.Forms.CheckBox
-        Me.SecondHeadingLabel = New System.Windows.Forms.Label
+        Me.NasalisedFootnoteLabel = New System.Windows.Forms.Label
         Me.BalloonEnabledCheck = New System.Windows.Forms.CheckBox
         Me.Tabs = New System.Windows.Forms.TabControl
         Me.HotKeyPage = New System.Windows.Forms.TabPage
@@ -39,41 +39,41 @@ Partial Class SettingsForm
         Me.HotKeyIsCheck = New System.Windows.Forms.CheckBox
         Me.BalloonFootnoteLabel = New System.Windows.Forms.Label
         Me.BalloonDisplayCheck = New System.Windows.Forms.CheckBox
-        Me.BalloonPage = New System.Windows.Forms.TabPage
-        Me.BalloonGroup = New System.Windows.Forms.GroupBox
-        Me.BalloonSizeLabel = New System.Windows.Forms.Label
-        Me.BalloonUnitsLabel = New System.Windows.Forms.Label
-        Me.BalloonTitleLabel = New System.Windows.Forms.Label
-        Me.BalloonBodyLabel = New System.Windows.Forms.Label
-        Me.BalloonHeaderLabel = New System.Windows.Forms.Label
-        Me.BalloonLabelC = New System.Windows.Forms.Label
-        Me.BalloonLabelB = New System.Windows.Forms.Label
-        Me.BalloonLabelA = New System.Windows.Forms.Label
-        Me.HotKeyCancelButton = New System.Windows.Forms.Button
-        Me.BalloonCancelButton = New System.Windows.Forms.Button
-        Me.MessageList = New System.Windows.Forms.ListView
-        Me.FirstColumn = New System.Windows.Forms.ColumnHeader
-        Me.SecondColumn = New System.Windows.Forms.ColumnHeader
-        Me.ThirdColumn = New System.Windows.Forms.ColumnHeader
+        Me.DictionaryPage = New System.Windows.Forms.TabPage
+        Me.NameListGroup = New System.Windows.Forms.GroupBox
+        Me.FilterValueLabel = New System.Windows.Forms.Label
+        Me.FilterLabel = New System.Windows.Forms.Label
+        Me.SwitchValueLabel = New System.Windows.Forms.Label
+        Me.LanguageValueLabel = New System.Windows.Forms.Label
+        Me.DocumentValueLabel = New System.Windows.Forms.Label
+        Me.SwitchLabel = New System.Windows.Forms.Label
+        Me.LanguageLabel = New System.Windows.Forms.Label
+        Me.DocumentLabel = New System.Windows.Forms.Label
+        Me.PropertiesButton = New System.Windows.Forms.Button
+        Me.AddNewButton = New System.Windows.Forms.Button
+        Me.DocumentList = New System.Windows.Forms.ListView
+        Me.DocumentColumn = New System.Windows.Forms.ColumnHeader
+        Me.DictionaryColumn = New System.Windows.Forms.ColumnHeader
+        Me.LanguageColumn = New System.Windows.Forms.ColumnHeader
         Me.IconList = New System.Windows.Forms.ImageList(Me.components)
         Me.DismissButton = New System.Windows.Forms.Button
         Me.SaveButton = New System.Windows.Forms.Button
         Me.Tabs.SuspendLayout()
         Me.HotKeyPage.SuspendLayout()
         CType(Me.PictureIcon, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.BalloonPage.SuspendLayout()
-        Me.BalloonGroup.SuspendLayout()
+        Me.DictionaryPage.SuspendLayout()
+        Me.NameListGroup.SuspendLayout()
         Me.SuspendLayout()
         '
-        'HeadingLabel
+        'HotKeyFootnoteLabel
         '
-        Me.HeadingLabel.AutoSize = True
-        Me.HeadingLabel.ForeColor = System.Drawing.Color.SteelBlue
-        Me.HeadingLabel.Location = New System.Drawing.Point(30, 69)
-        Me.HeadingLabel.Name = "Label1"
-        Me.HeadingLabel.Size = New System.Drawing.Size(166, 13)
-        Me.HeadingLabel.TabIndex = 0
-        Me.HeadingLabel.Text = "Invocation Requires Administrator"
+        Me.HotKeyFootnoteLabel.AutoSize = True
+        Me.HotKeyFootnoteLabel.ForeColor = System.Drawing.Color.SteelBlue
+        Me.HotKeyFootnoteLabel.Location = New System.Drawing.Point(30, 69)
+        Me.HotKeyFootnoteLabel.Name = "Label1"
+        Me.HotKeyFootnoteLabel.Size = New System.Drawing.Size(166, 13)
+        Me.HotKeyFootnoteLabel.TabIndex = 0
+        Me.HotKeyFootnoteLabel.Text = "Invocation Requires Administrator"
         '
         'CtrlCheck
         '
@@ -126,15 +126,15 @@ Partial Class SettingsForm
         Me.NasalisedCheck.Text = "Intelligent Mapping"
         Me.NasalisedCheck.UseVisualStyleBackColor = True
         '
-        'SecondHeadingLabel
+        'NasalisedFootnoteLabel
         '
-        Me.SecondHeadingLabel.AutoSize = True
-        Me.SecondHeadingLabel.ForeColor = System.Drawing.Color.SteelBlue
-        Me.SecondHeadingLabel.Location = New System.Drawing.Point(30, 143)
-        Me.SecondHeadingLabel.Name = "Label2"
-        Me.SecondHeadingLabel.Size = New System.Drawing.Size(198, 13)
-        Me.SecondHeadingLabel.TabIndex = 9
-        Me.SecondHeadingLabel.Text = "Allow Nasalised Characters on Hotkeys"
+        Me.NasalisedFootnoteLabel.AutoSize = True
+        Me.NasalisedFootnoteLabel.ForeColor = System.Drawing.Color.SteelBlue
+        Me.NasalisedFootnoteLabel.Location = New System.Drawing.Point(30, 143)
+        Me.NasalisedFootnoteLabel.Name = "Label2"
+        Me.NasalisedFootnoteLabel.Size = New System.Drawing.Size(198, 13)
+        Me.NasalisedFootnoteLabel.TabIndex = 9
+        Me.NasalisedFootnoteLabel.Text = "Allow Nasalised Characters on Hotkeys"
         '
         'BalloonEnabledCheck
         '
@@ -149,7 +149,7 @@ Partial Class SettingsForm
         'Tabs
         '
         Me.Tabs.Controls.Add(Me.HotKeyPage)
-        Me.Tabs.Controls.Add(Me.BalloonPage)
+        Me.Tabs.Controls.Add(Me.DictionaryPage)
         Me.Tabs.Location = New System.Drawing.Point(12, 12)
         Me.Tabs.Name = "TabControl1"
         Me.Tabs.SelectedIndex = 0
@@ -163,10 +163,10 @@ Partial Class SettingsForm
         Me.HotKeyPage.Controls.Add(Me.BalloonFootnoteLabel)
         Me.HotKeyPage.Controls.Add(Me.BalloonDisplayCheck)
         Me.HotKeyPage.Controls.Add(Me.KeyCombo)
-        Me.HotKeyPage.Controls.Add(Me.HeadingLabel)
+        Me.HotKeyPage.Controls.Add(Me.HotKeyFootnoteLabel)
         Me.HotKeyPage.Controls.Add(Me.BalloonEnabledCheck)
         Me.HotKeyPage.Controls.Add(Me.CtrlCheck)
-        Me.HotKeyPage.Controls.Add(Me.SecondHeadingLabel)
+        Me.HotKeyPage.Controls.Add(Me.NasalisedFootnoteLabel)
         Me.HotKeyPage.Controls.Add(Me.ShiftCheck)
         Me.HotKeyPage.Controls.Add(Me.AltCheck)
         Me.HotKeyPage.Controls.Add(Me.NasalisedCheck)
@@ -218,160 +218,160 @@ Partial Class SettingsForm
         Me.BalloonDisplayCheck.Text = "Show Balloon Tooltips (can activate crashes)"
         Me.BalloonDisplayCheck.UseVisualStyleBackColor = True
         '
-        'BalloonPage
+        'DictionaryPage
         '
-        Me.BalloonPage.Controls.Add(Me.BalloonGroup)
-        Me.BalloonPage.Controls.Add(Me.HotKeyCancelButton)
-        Me.BalloonPage.Controls.Add(Me.BalloonCancelButton)
-        Me.BalloonPage.Controls.Add(Me.MessageList)
-        Me.BalloonPage.Location = New System.Drawing.Point(4, 22)
-        Me.BalloonPage.Name = "TabPage2"
-        Me.BalloonPage.Padding = New System.Windows.Forms.Padding(3)
-        Me.BalloonPage.Size = New System.Drawing.Size(330, 367)
-        Me.BalloonPage.TabIndex = 1
-        Me.BalloonPage.Text = "Dictionary Edit"
-        Me.BalloonPage.UseVisualStyleBackColor = True
+        Me.DictionaryPage.Controls.Add(Me.NameListGroup)
+        Me.DictionaryPage.Controls.Add(Me.PropertiesButton)
+        Me.DictionaryPage.Controls.Add(Me.AddNewButton)
+        Me.DictionaryPage.Controls.Add(Me.DocumentList)
+        Me.DictionaryPage.Location = New System.Drawing.Point(4, 22)
+        Me.DictionaryPage.Name = "TabPage2"
+        Me.DictionaryPage.Padding = New System.Windows.Forms.Padding(3)
+        Me.DictionaryPage.Size = New System.Drawing.Size(330, 367)
+        Me.DictionaryPage.TabIndex = 1
+        Me.DictionaryPage.Text = "Dictionary Edit"
+        Me.DictionaryPage.UseVisualStyleBackColor = True
         '
-        'BalloonGroup
+        'NameListGroup
         '
-        Me.BalloonGroup.Controls.Add(Me.BalloonSizeLabel)
-        Me.BalloonGroup.Controls.Add(Me.BalloonUnitsLabel)
-        Me.BalloonGroup.Controls.Add(Me.BalloonTitleLabel)
-        Me.BalloonGroup.Controls.Add(Me.BalloonBodyLabel)
-        Me.BalloonGroup.Controls.Add(Me.BalloonHeaderLabel)
-        Me.BalloonGroup.Controls.Add(Me.BalloonLabelC)
-        Me.BalloonGroup.Controls.Add(Me.BalloonLabelB)
-        Me.BalloonGroup.Controls.Add(Me.BalloonLabelA)
-        Me.BalloonGroup.Location = New System.Drawing.Point(6, 233)
-        Me.BalloonGroup.Name = "GroupBox1"
-        Me.BalloonGroup.Size = New System.Drawing.Size(318, 129)
-        Me.BalloonGroup.TabIndex = 3
-        Me.BalloonGroup.TabStop = False
-        Me.BalloonGroup.Text = "Name List"
+        Me.NameListGroup.Controls.Add(Me.FilterValueLabel)
+        Me.NameListGroup.Controls.Add(Me.FilterLabel)
+        Me.NameListGroup.Controls.Add(Me.SwitchValueLabel)
+        Me.NameListGroup.Controls.Add(Me.LanguageValueLabel)
+        Me.NameListGroup.Controls.Add(Me.DocumentValueLabel)
+        Me.NameListGroup.Controls.Add(Me.SwitchLabel)
+        Me.NameListGroup.Controls.Add(Me.LanguageLabel)
+        Me.NameListGroup.Controls.Add(Me.DocumentLabel)
+        Me.NameListGroup.Location = New System.Drawing.Point(6, 233)
+        Me.NameListGroup.Name = "GroupBox1"
+        Me.NameListGroup.Size = New System.Drawing.Size(318, 129)
+        Me.NameListGroup.TabIndex = 3
+        Me.NameListGroup.TabStop = False
+        Me.NameListGroup.Text = "Name List"
         '
-        'BalloonSizeLabel
+        'FilterValueLabel
         '
-        Me.BalloonSizeLabel.AutoSize = True
-        Me.BalloonSizeLabel.Location = New System.Drawing.Point(78, 103)
-        Me.BalloonSizeLabel.Name = "Label14"
-        Me.BalloonSizeLabel.Size = New System.Drawing.Size(62, 13)
-        Me.BalloonSizeLabel.TabIndex = 7
-        Me.BalloonSizeLabel.Text = "Search For"
+        Me.FilterValueLabel.AutoSize = True
+        Me.FilterValueLabel.Location = New System.Drawing.Point(78, 103)
+        Me.FilterValueLabel.Name = "Label14"
+        Me.FilterValueLabel.Size = New System.Drawing.Size(62, 13)
+        Me.FilterValueLabel.TabIndex = 7
+        Me.FilterValueLabel.Text = "Search For"
         '
-        'BalloonUnitsLabel
+        'FilterLabel
         '
-        Me.BalloonUnitsLabel.AutoSize = True
-        Me.BalloonUnitsLabel.Location = New System.Drawing.Point(14, 103)
-        Me.BalloonUnitsLabel.Name = "Label13"
-        Me.BalloonUnitsLabel.Size = New System.Drawing.Size(31, 13)
-        Me.BalloonUnitsLabel.TabIndex = 6
-        Me.BalloonUnitsLabel.Text = "Filter"
+        Me.FilterLabel.AutoSize = True
+        Me.FilterLabel.Location = New System.Drawing.Point(14, 103)
+        Me.FilterLabel.Name = "Label13"
+        Me.FilterLabel.Size = New System.Drawing.Size(31, 13)
+        Me.FilterLabel.TabIndex = 6
+        Me.FilterLabel.Text = "Filter"
         '
-        'BalloonTitleLabel
+        'SwitchValueLabel
         '
-        Me.BalloonTitleLabel.AutoSize = True
-        Me.BalloonTitleLabel.Location = New System.Drawing.Point(78, 77)
-        Me.BalloonTitleLabel.Name = "Label6"
-        Me.BalloonTitleLabel.Size = New System.Drawing.Size(22, 13)
-        Me.BalloonTitleLabel.TabIndex = 5
-        Me.BalloonTitleLabel.Text = "Yes"
+        Me.SwitchValueLabel.AutoSize = True
+        Me.SwitchValueLabel.Location = New System.Drawing.Point(78, 77)
+        Me.SwitchValueLabel.Name = "Label6"
+        Me.SwitchValueLabel.Size = New System.Drawing.Size(22, 13)
+        Me.SwitchValueLabel.TabIndex = 5
+        Me.SwitchValueLabel.Text = "Yes"
         '
-        'BalloonBodyLabel
+        'LanguageValueLabel
         '
-        Me.BalloonBodyLabel.AutoSize = True
-        Me.BalloonBodyLabel.Location = New System.Drawing.Point(78, 53)
-        Me.BalloonBodyLabel.Name = "Label5"
-        Me.BalloonBodyLabel.Size = New System.Drawing.Size(31, 13)
-        Me.BalloonBodyLabel.TabIndex = 4
-        Me.BalloonBodyLabel.Text = "Text"
+        Me.LanguageValueLabel.AutoSize = True
+        Me.LanguageValueLabel.Location = New System.Drawing.Point(78, 53)
+        Me.LanguageValueLabel.Name = "Label5"
+        Me.LanguageValueLabel.Size = New System.Drawing.Size(31, 13)
+        Me.LanguageValueLabel.TabIndex = 4
+        Me.LanguageValueLabel.Text = "Text"
         '
-        'BalloonHeaderLabel
+        'DocumentValueLabel
         '
-        Me.BalloonHeaderLabel.AutoSize = True
-        Me.BalloonHeaderLabel.Location = New System.Drawing.Point(78, 27)
-        Me.BalloonHeaderLabel.Name = "Label4"
-        Me.BalloonHeaderLabel.Size = New System.Drawing.Size(88, 13)
-        Me.BalloonHeaderLabel.TabIndex = 3
-        Me.BalloonHeaderLabel.Text = "Pairing ListCtrl+N"
+        Me.DocumentValueLabel.AutoSize = True
+        Me.DocumentValueLabel.Location = New System.Drawing.Point(78, 27)
+        Me.DocumentValueLabel.Name = "Label4"
+        Me.DocumentValueLabel.Size = New System.Drawing.Size(88, 13)
+        Me.DocumentValueLabel.TabIndex = 3
+        Me.DocumentValueLabel.Text = "Pairing ListCtrl+N"
         '
-        'BalloonLabelC
+        'SwitchLabel
         '
-        Me.BalloonLabelC.AutoSize = True
-        Me.BalloonLabelC.Location = New System.Drawing.Point(14, 77)
-        Me.BalloonLabelC.Name = "Label3"
-        Me.BalloonLabelC.Size = New System.Drawing.Size(47, 13)
-        Me.BalloonLabelC.TabIndex = 2
-        Me.BalloonLabelC.Text = "Switch:"
+        Me.SwitchLabel.AutoSize = True
+        Me.SwitchLabel.Location = New System.Drawing.Point(14, 77)
+        Me.SwitchLabel.Name = "Label3"
+        Me.SwitchLabel.Size = New System.Drawing.Size(47, 13)
+        Me.SwitchLabel.TabIndex = 2
+        Me.SwitchLabel.Text = "Switch:"
         '
-        'BalloonLabelB
+        'LanguageLabel
         '
-        Me.BalloonLabelB.AutoSize = True
-        Me.BalloonLabelB.Location = New System.Drawing.Point(14, 53)
-        Me.BalloonLabelB.Name = "Label10"
-        Me.BalloonLabelB.Size = New System.Drawing.Size(62, 13)
-        Me.BalloonLabelB.TabIndex = 1
-        Me.BalloonLabelB.Text = "Language:"
+        Me.LanguageLabel.AutoSize = True
+        Me.LanguageLabel.Location = New System.Drawing.Point(14, 53)
+        Me.LanguageLabel.Name = "Label10"
+        Me.LanguageLabel.Size = New System.Drawing.Size(62, 13)
+        Me.LanguageLabel.TabIndex = 1
+        Me.LanguageLabel.Text = "Language:"
         '
-        'BalloonLabelA
+        'DocumentLabel
         '
-        Me.BalloonLabelA.AutoSize = True
-        Me.BalloonLabelA.Location = New System.Drawing.Point(14, 27)
-        Me.BalloonLabelA.Name = "Label11"
-        Me.BalloonLabelA.Size = New System.Drawing.Size(61, 13)
-        Me.BalloonLabelA.TabIndex = 0
-        Me.BalloonLabelA.Text = "Document"
+        Me.DocumentLabel.AutoSize = True
+        Me.DocumentLabel.Location = New System.Drawing.Point(14, 27)
+        Me.DocumentLabel.Name = "Label11"
+        Me.DocumentLabel.Size = New System.Drawing.Size(61, 13)
+        Me.DocumentLabel.TabIndex = 0
+        Me.DocumentLabel.Text = "Document"
         '
-        'HotKeyCancelButton
+        'PropertiesButton
         '
-        Me.HotKeyCancelButton.DialogResult = System.Windows.Forms.DialogResult.Cancel
-        Me.HotKeyCancelButton.Enabled = False
-        Me.HotKeyCancelButton.Location = New System.Drawing.Point(87, 191)
-        Me.HotKeyCancelButton.Name = "Button1"
-        Me.HotKeyCancelButton.Size = New System.Drawing.Size(75, 23)
-        Me.HotKeyCancelButton.TabIndex = 2
-        Me.HotKeyCancelButton.Text = "Properties"
-        Me.HotKeyCancelButton.UseVisualStyleBackColor = True
+        Me.PropertiesButton.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.PropertiesButton.Enabled = False
+        Me.PropertiesButton.Location = New System.Drawing.Point(87, 191)
+        Me.PropertiesButton.Name = "Button1"
+        Me.PropertiesButton.Size = New System.Drawing.Size(75, 23)
+        Me.PropertiesButton.TabIndex = 2
+        Me.PropertiesButton.Text = "Properties"
+        Me.PropertiesButton.UseVisualStyleBackColor = True
         '
-        'BalloonCancelButton
+        'AddNewButton
         '
-        Me.BalloonCancelButton.DialogResult = System.Windows.Forms.DialogResult.Cancel
-        Me.BalloonCancelButton.Enabled = False
-        Me.BalloonCancelButton.Location = New System.Drawing.Point(6, 191)
-        Me.BalloonCancelButton.Name = "Button2"
-        Me.BalloonCancelButton.Size = New System.Drawing.Size(75, 23)
-        Me.BalloonCancelButton.TabIndex = 1
-        Me.BalloonCancelButton.Text = "Add New"
-        Me.BalloonCancelButton.UseVisualStyleBackColor = True
+        Me.AddNewButton.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.AddNewButton.Enabled = False
+        Me.AddNewButton.Location = New System.Drawing.Point(6, 191)
+        Me.AddNewButton.Name = "Button2"
+        Me.AddNewButton.Size = New System.Drawing.Size(75, 23)
+        Me.AddNewButton.TabIndex = 1
+        Me.AddNewButton.Text = "Add New"
+        Me.AddNewButton.UseVisualStyleBackColor = True
         '
-        'MessageList
+        'DocumentList
         '
-        Me.MessageList.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.FirstColumn, Me.SecondColumn, Me.ThirdColumn})
-        Me.MessageList.HideSelection = False
-        Me.MessageList.Items.AddRange(New System.Windows.Forms.ListViewItem() {ListViewItem1})
-        Me.MessageList.Location = New System.Drawing.Point(6, 6)
-        Me.MessageList.Name = "ListView1"
-        Me.MessageList.Size = New System.Drawing.Size(318, 179)
-        Me.MessageList.SmallImageList = Me.IconList
-        Me.MessageList.StateImageList = Me.IconList
-        Me.MessageList.TabIndex = 0
-        Me.MessageList.UseCompatibleStateImageBehavior = False
-        Me.MessageList.View = System.Windows.Forms.View.Details
+        Me.DocumentList.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.DocumentColumn, Me.DictionaryColumn, Me.LanguageColumn})
+        Me.DocumentList.HideSelection = False
+        Me.DocumentList.Items.AddRange(New System.Windows.Forms.ListViewItem() {ListViewItem1})
+        Me.DocumentList.Location = New System.Drawing.Point(6, 6)
+        Me.DocumentList.Name = "ListView1"
+        Me.DocumentList.Size = New System.Drawing.Size(318, 179)
+        Me.DocumentList.SmallImageList = Me.IconList
+        Me.DocumentList.StateImageList = Me.IconList
+        Me.DocumentList.TabIndex = 0
+        Me.DocumentList.UseCompatibleStateImageBehavior = False
+        Me.DocumentList.View = System.Windows.Forms.View.Details
         '
-        'FirstColumn
+        'DocumentColumn
         '
-        Me.FirstColumn.Text = "Document Path/Name"
-        Me.FirstColumn.Width = 110
+        Me.DocumentColumn.Text = "Document Path/Name"
+        Me.DocumentColumn.Width = 110
         '
-        'SecondColumn
+        'DictionaryColumn
         '
-        Me.SecondColumn.Text = "Dictionary Edit"
-        Me.SecondColumn.Width = 110
+        Me.DictionaryColumn.Text = "Dictionary Edit"
+        Me.DictionaryColumn.Width = 110
         '
-        'ThirdColumn
+        'LanguageColumn
         '
-        Me.ThirdColumn.Text = "Language"
-        Me.ThirdColumn.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.ThirdColumn.Width = 90
+        Me.LanguageColumn.Text = "Language"
+        Me.LanguageColumn.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.LanguageColumn.Width = 90
         '
         'IconList
         '
@@ -416,38 +416,38 @@ Partial Class SettingsForm
         Me.HotKeyPage.ResumeLayout(False)
         Me.HotKeyPage.PerformLayout()
         CType(Me.PictureIcon, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.BalloonPage.ResumeLayout(False)
-        Me.BalloonGroup.ResumeLayout(False)
-        Me.BalloonGroup.PerformLayout()
+        Me.DictionaryPage.ResumeLayout(False)
+        Me.NameListGroup.ResumeLayout(False)
+        Me.NameListGroup.PerformLayout()
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents HeadingLabel As System.Windows.Forms.Label
+    Friend WithEvents HotKeyFootnoteLabel As System.Windows.Forms.Label
     Friend WithEvents CtrlCheck As System.Windows.Forms.CheckBox
     Friend WithEvents ShiftCheck As System.Windows.Forms.CheckBox
     Friend WithEvents AltCheck As System.Windows.Forms.CheckBox
     Friend WithEvents KeyCombo As System.Windows.Forms.ComboBox
     Friend WithEvents NasalisedCheck As System.Windows.Forms.CheckBox
-    Friend WithEvents SecondHeadingLabel As System.Windows.Forms.Label
+    Friend WithEvents NasalisedFootnoteLabel As System.Windows.Forms.Label
     Friend WithEvents BalloonEnabledCheck As System.Windows.Forms.CheckBox
     Friend WithEvents Tabs As System.Windows.Forms.TabControl
     Friend WithEvents HotKeyPage As System.Windows.Forms.TabPage
-    Friend WithEvents BalloonPage As System.Windows.Forms.TabPage
-    Friend WithEvents HotKeyCancelButton As System.Windows.Forms.Button
-    Friend WithEvents BalloonCancelButton As System.Windows.Forms.Button
-    Friend WithEvents MessageList As System.Windows.Forms.ListView
-    Friend WithEvents FirstColumn As System.Windows.Forms.ColumnHeader
-    Friend WithEvents SecondColumn As System.Windows.Forms.ColumnHeader
-    Friend WithEvents ThirdColumn As System.Windows.Forms.ColumnHeader
-    Friend WithEvents BalloonGroup As System.Windows.Forms.GroupBox
-    Friend WithEvents BalloonSizeLabel As System.Windows.Forms.Label
-    Friend WithEvents BalloonUnitsLabel As System.Windows.Forms.Label
-    Friend WithEvents BalloonTitleLabel As System.Windows.Forms.Label
-    Friend WithEvents BalloonBodyLabel As System.Windows.Forms.Label
-    Friend WithEvents BalloonHeaderLabel As System.Windows.Forms.Label
-    Friend WithEvents BalloonLabelC As System.Windows.Forms.Label
-    Friend WithEvents BalloonLabelB As System.Windows.Forms.Label
-    Friend WithEvents BalloonLabelA As System.Windows.Forms.Label
+    Friend WithEvents DictionaryPage As System.Windows.Forms.TabPage
+    Friend WithEvents PropertiesButton As System.Windows.Forms.Button
+    Friend WithEvents AddNewButton As System.Windows.Forms.Button
+    Friend WithEvents DocumentList As System.Windows.Forms.ListView
+    Friend WithEvents DocumentColumn As System.Windows.Forms.ColumnHeader
+    Friend WithEvents DictionaryColumn As System.Windows.Forms.ColumnHeader
+    Friend WithEvents LanguageColumn As System.Windows.Forms.ColumnHeader
+    Friend WithEvents NameListGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents FilterValueLabel As System.Windows.Forms.Label
+    Friend WithEvents FilterLabel As System.Windows.Forms.Label
+    Friend WithEvents SwitchValueLabel As System.Windows.Forms.Label
+    Friend WithEvents LanguageValueLabel As System.Windows.Forms.Label
+    Friend WithEvents DocumentValueLabel As System.Windows.Forms.Label
+    Friend WithEvents SwitchLabel As System.Windows.Forms.Label
+    Friend WithEvents LanguageLabel As System.Windows.Forms.Label
+    Friend WithEvents DocumentLabel As System.Windows.Forms.Label
     Friend WithEvents DismissButton As System.Windows.Forms.Button
     Friend WithEvents SaveButton As System.Windows.Forms.Button
     Friend WithEvents IconList As System.Windows.Forms.ImageList
