@@ -47,7 +47,7 @@ Public NotInheritable Class SettingsForm
         CtrlCheck.Checked = KeyState.HotCtrl
         ShiftCheck.Checked = KeyState.HotShift
         AltCheck.Checked = KeyState.HotAlt
-        KeyCombo.SelectedItem = CStr(KeyState.HotKeyStr)
+        KeyCombo.SelectedItem = KeyState.HotKeyStr
         BalloonEnabledCheck.Checked = KeyState.BalloonEnabled
         BalloonDisplayCheck.Checked = KeyState.BalloonDisplay
         NasalisedCheck.Checked = KeyState.Nasalised
